@@ -11,8 +11,8 @@ Friend Class Form1
        Private Declare Function CommError Lib "ca100.dll" () As Byte    'Retorna o erro na comunicacao (Numero da Porta Incorreta, Falha da Linha,...)
        Private Declare Function Suspende Lib "ca100.dll" () As Integer 'Suspende a rotina de Timer da comunicacao
        Private Declare Function Ativa Lib "ca100.dll" () As Integer    'Ativa a rotina de Timer
-       Private Declare Function SendToTerm Lib "ca100.dll" (ByVal p1 As Short, ByRef p2 As String) As Integer 'Envia dados ao microterminal
-       Private Declare Function ReadFromTerm Lib "ca100.dll" (ByVal p1 As Short, ByRef P2 As String) As Integer 'recebe os dados do microterm ierminal
+       Private Declare Function SendToTerm Lib "ca100.dll" (ByVal p1 As Short, <MarshalAs(UnmanagedType.LPStr)> ByRef p2 As String) As Integer 'Envia dados ao microterminal
+       Private Declare Function ReadFromTerm Lib "ca100.dll" (ByVal p1 As Short, <MarshalAs(UnmanagedType.LPStr)> ByRef P2 As String) As Integer 'recebe os dados do microterm ierminal
        Private Declare Function NTerm Lib "ca100.dll" () As Integer
        Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
        Private NumTerm As Byte 'idica a quantidade de microterminais que a placa pode atender (até 32)
@@ -182,7 +182,7 @@ Friend Class Form1
 
        Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
            Dim Comando As Byte
-           Dim terminal As Byte
+           Dim terminal As Short
            'Leitura dos microterminais
            For terminal = 0 To NumTerm - 1
                'realiza a leitura dos microterminais
