@@ -53,7 +53,7 @@ Public Class Form1Tests
             job(form)
         Finally
             form.Close()
-            Application.DoEvents()
+            Application.DoEvents() ' takes the closed window off the display before the next test looks
         End Try
     End Sub
 
