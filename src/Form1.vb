@@ -31,7 +31,7 @@ Friend Class Form1
        ''' Every library call overwrites this. It holds the received byte count only right after
        ''' ReadFromTerm.
        ''' </summary>
-       Private a As Integer 'confirma se recebeu dado do microterminal (a>0 representa o número de bytes recebidos)
+       Private Retorno As Integer 'confirma se recebeu dado do microterminal (Retorno>0 representa o número de bytes recebidos)
        Private TerminalMostrado As Byte
 
        Public Sub New()
@@ -88,14 +88,14 @@ Friend Class Form1
         Dim ErroStr As Object
 
         'Conecta com a porta de comunicacao e inicia
-        a = StartCom()
-        If a <> 0 Then
+        Retorno = StartCom()
+        If Retorno <> 0 Then
             ' Only codes 2 and 5 get an explanation line. Any other code shows just the number,
             ' for example "Erro 7 na abertura...".
-            ErroStr = "Erro" & Str(a) & " na abertura da porta de comunicação!"
-            If a = 2 Then
+            ErroStr = "Erro" & Str(Retorno) & " na abertura da porta de comunicação!"
+            If Retorno = 2 Then
                 StringGenerica = StringGenerica + vbCrLf + "Porta não encontrada"
-            ElseIf a = 5 Then
+            ElseIf Retorno = 5 Then
                 StringGenerica = StringGenerica + vbCrLf + "Porta Ocupada. Verifique se outra aplicação não está utilizando a porta."
             End If
             MsgBox(ErroStr & StringGenerica, MsgBoxStyle.SystemModal + MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Exemplo VB")
@@ -156,15 +156,15 @@ Friend Class Form1
         'libera e reativa a porta, pois o erro pode ter ocorrido
         'por causa de uma desconexao acidental ou algum outro motivo
         ' ----------------------------------------------------
-        a = EndCom()
-        a = StartCom()
+        Retorno = EndCom()
+        Retorno = StartCom()
         ' ----------------------------------------------------
 
         Timer1.Enabled = True
     End Sub
     Private Sub Form1_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
         'Desconecta com a porta serial
-        a = EndCom()
+        Retorno = EndCom()
     End Sub
 	Private Sub Label6_Click()
 	
@@ -181,28 +181,28 @@ Friend Class Form1
 
 
        Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
-           Dim Comando As Byte
+           Dim Erro As Byte
            Dim terminal As Short
            'Leitura dos microterminais
            For terminal = 0 To NumTerm - 1
                'realiza a leitura dos microterminais
-               Me.a = ReadFromTerm(terminal, StringRecebida.Value)
+               Me.Retorno = ReadFromTerm(terminal, StringRecebida.Value)
                ' A terminal gets a reply only in the tick in which it sent data.
-               If Me.a > 0 Then 'Recebeu leitura de dado
+               If Me.Retorno > 0 Then 'Recebeu leitura de dado
                    BufferDeRecepcao(terminal) = StringRecebida.Value
                    MostraCartao(terminal) 'ira apresentar na tela o que foi enviado pelo terminal
                    ' The return value of ValidaCartao is what the terminal receives. Right now
                    ' every terminal gets the current TxtMensagem text, whatever it sent.
                    BufferDeTransmissao(terminal) = ValidaCartao(StringRecebida.Value) 'sua funcao é verificar o que foi enviado e retornar o que será transmitido para o terminal referenciado
-                   a = SendToTerm(terminal, BufferDeTransmissao(terminal))
+                   Retorno = SendToTerm(terminal, BufferDeTransmissao(terminal))
                End If
            Next 'Proximo numero de terminal
 
            'Le os erros na comunicação serial
-           Comando = CommError()
+           Erro = CommError()
            ' Errors are read once per tick, after all terminals have been polled.
-           If Comando <> 0 Then 'ocorreu alguerro na comunicação
-               TrataErroCom(Comando)
+           If Erro <> 0 Then 'ocorreu alguerro na comunicação
+               TrataErroCom(Erro)
            End If
        End Sub
        Private Sub TxtCartao_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TxtCartao.KeyPress
